@@ -124,8 +124,8 @@ Public Class frmMain
                         ' a.txt in folders A, B and C, A and B are listed when B is seen, and only
                         ' C is added when C is seen. The key built here must be the same string as
                         ' aryFi.FullName for that file, or the file is listed twice.
-                        If m1.Contains(mDir(i).ToString & "\" & mFile(i)) = False Then                  'Search for files that match and Filename is not already displayed in the ListView
-                            m1.Add(mDir(i).ToString & "\" & mFile(i).ToString)                          'Add Filename to the m1 array to avoid duplicates in mFile
+                        If m1.Contains(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i)) = False Then                  'Search for files that match and Filename is not already displayed in the ListView
+                            m1.Add(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i).ToString)                          'Add Filename to the m1 array to avoid duplicates in mFile
                             liFind = Me.lvwFiles.Items.Add(mFile(i).ToString)                           'Add a listview item with filename
                             liFind.SubItems.Add(mDir(i).ToString)                                       'Add Filename directory
                             liFind.SubItems.Add(mSize(i).ToString)                                      'Add Filename Size
@@ -175,8 +175,8 @@ Public Class frmMain
                 For i = 0 To intCurFile - 1
                     ' Both the name and the byte length must match.
                     If (mFile(i).ToString = aryFi.Name And mSize(i) = aryFi.Length) Then                'else if filename and size matches
-                        If m1.Contains(mDir(i).ToString & "\" & mFile(i)) = False Then                  '''If we have an original file to compare to
-                            m1.Add(mDir(i).ToString & "\" & mFile(i).ToString)
+                        If m1.Contains(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i)) = False Then                  '''If we have an original file to compare to
+                            m1.Add(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i).ToString)
                             liFind = Me.lvwFiles.Items.Add(mFile(i).ToString)
                             liFind.SubItems.Add(mDir(i).ToString)
                             liFind.SubItems.Add(mSize(i).ToString)
@@ -227,8 +227,8 @@ Public Class frmMain
                         ' Equal CRC32 values are taken as equal contents. A 32-bit checksum can
                         ' coincide for two different files of the same size.
                         If CheckCRC32(mDir(i).ToString & "\" & mFile(i).ToString) = CheckCRC32(aryFi.FullName) Then ' Check the file's contents using CRC32 class
-                            If m1.Contains(mDir(i).ToString & "\" & mFile(i)) = False Then                  '''If we have an original file to compare to
-                                m1.Add(mDir(i).ToString & "\" & mFile(i).ToString)
+                            If m1.Contains(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i)) = False Then                  '''If we have an original file to compare to
+                                m1.Add(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i).ToString)
                                 liFind = Me.lvwFiles.Items.Add(mFile(i).ToString)
                                 liFind.SubItems.Add(mDir(i).ToString)
                                 liFind.SubItems.Add(mSize(i).ToString)
