@@ -37,9 +37,9 @@ Public Class frmMain
     Private m1 As New ArrayList                                                     'Create another array for storing paths
 
     ''' <summary>
-    ''' Short limits this index to 32767, while intCurFile is a Long.
+    ''' An Integer, as an ArrayList index is, so it reaches every file that intCurFile counts.
     ''' </summary>
-    Dim i As Short                                                                  'Loop counter
+    Dim i As Integer                                                                'Loop counter
     Dim intFiles As Long                                                            'Number of files to scan
     Dim intCurFile As Long                                                          'Number of files scanned so far
     Dim intScan As Integer                                                          'Set to 1 after a folder has been scanned
@@ -285,7 +285,7 @@ Public Class frmMain
                         strTxt = "Filename" & "," & "Directory" & "," & "Bytes" & "," & "Modified" 'Write the header row 
                         myStream.WriteLine(strTxt)
                         For Each foo In Me.lvwFiles.Items
-                            strTxt = foo.Text & "," & foo.SubItems(1).Text & "," & foo.SubItems(2).Text & "," & foo.SubItems(3).Text ' Write the data
+                            strTxt = csvField(foo.Text) & "," & csvField(foo.SubItems(1).Text) & "," & csvField(foo.SubItems(2).Text) & "," & csvField(foo.SubItems(3).Text) ' Write the data
                             myStream.WriteLine(strTxt)
                         Next
                     End If
@@ -302,6 +302,12 @@ Public Class frmMain
             End If
         End Try
     End Sub
+
+    'Quote a CSV field that holds a comma or a quote, doubling its quotes.
+    Function csvField(ByVal strField As String) As String
+        If strField.IndexOfAny(New Char() {","c, """"c}) < 0 Then Return strField
+        Return """" & strField.Replace("""", """""") & """"
+    End Function
 
     Private Sub ToolBar_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles ToolBar.ButtonClick
         ' Buttons are told apart by their ToolTipText, so these strings must match the designer
@@ -365,9 +371,12 @@ Public Class frmMain
         ' Read access with FileShare.Read lets other programs read the file while it is hashed,
         ' but not write to it. 8192 is the read buffer size in bytes.
         fs = New IO.FileStream(Path, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read, CType(8192, Integer))
-        vRes = vCRC32.GetCrc32(fs)
-        CheckCRC32 = vRes
-        fs.Close()
+        Try
+            vRes = vCRC32.GetCrc32(fs)
+            CheckCRC32 = vRes
+        Finally
+            fs.Close()
+        End Try
     End Function
 
     'Count the number of files for scaning
@@ -410,7 +419,7 @@ Public Class frmMain
                         strFilenamePath = Me.lvwFiles.Items(itmIndex).SubItems(1).Text & "\" & Me.lvwFiles.Items(itmIndex).Text
                         ' Files no longer on disk are skipped, and their rows stay in the list.
                         If File.Exists(strFilenamePath) Then
-                            If File.GetAttributes(strFilenamePath) = FileAttributes.ReadOnly Then           ' Check if any files are READ only
+                            If (File.GetAttributes(strFilenamePath) And FileAttributes.ReadOnly) = FileAttributes.ReadOnly Then           ' Check if any files are READ only
                                 MsgBox("The file is read only and can not be deleted.")
                             Else
                                 File.Delete(strFilenamePath)                                                ' Delete the file

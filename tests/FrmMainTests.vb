@@ -47,6 +47,15 @@ Public Class FrmMainTests
     Public Sub NameSearchListsEachCopyOnceAndNoUniqueName()
         Dim root As String = MakeTree("A/a.txt=1", "B/a.txt=22", "C/a.txt=333", "A/b.txt=1")
         Assert.Equal({"a.txt|" & Path.Combine(root, "A"), "a.txt|" & Path.Combine(root, "B"), "a.txt|" & Path.Combine(root, "C")}, ScanRows(root, "rdoFileName"))
+        'More than 32768 files: the two d.txt come after 32768 others, so the compare loop counts past 32767
+        Dim big As String = MakeTree("A/d.txt=1", "d.txt=1")
+        For n As Integer = 0 To 32767                                               'In folders of 256, which Mono creates faster
+            Dim folder As String = Path.Combine(big, "A", "B", CStr(n \ 256))
+            Directory.CreateDirectory(folder)
+            File.WriteAllText(Path.Combine(folder, "u" & n), "")
+        Next
+        Assert.Equal({"d.txt|" & big, "d.txt|" & Path.Combine(big, "A")}, ScanRows(big, "rdoFileName"))
+        Directory.Delete(big, True)
     End Sub
 
     <Fact>
@@ -93,6 +102,27 @@ Public Class FrmMainTests
         Assert.Equal(&HCBF43926, vCRC32.GetCrc32(New MemoryStream(Text.Encoding.ASCII.GetBytes("123456789"))))
         Dim longer As Byte() = Enumerable.Range(0, 20000).Select(Function(n) CByte(n Mod 251)).ToArray()
         Assert.Equal(&H361FC6E7, vCRC32.GetCrc32(New MemoryStream(longer)))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesSelectedFilesAndRowsButKeepsReadOnlyOnes()
+        Dim root As String = MakeTree("A/.d.txt=1", "B/.d.txt=1", "C/.d.txt=1")
+        File.SetAttributes(Path.Combine(root, "B", ".d.txt"), FileAttributes.ReadOnly)   'Hidden as well, by its name
+        Dim f As frmMain = OpenMain()
+        Scanned(f, root)
+        f.mnuRescan.PerformClick()
+        For Each item As ListViewItem In f.lvwFiles.Items
+            item.Selected = item.SubItems(1).Text <> Path.Combine(root, "C")
+        Next
+        Dim answer As New Timer() With {.Interval = 100}                             'Answers Yes to each message box
+        AddHandler answer.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal).ToList().ForEach(Sub(o) o.DialogResult = DialogResult.Yes)
+        answer.Start()
+        f.mnuDelete.PerformClick()
+        answer.Stop()
+        Assert.False(File.Exists(Path.Combine(root, "A", ".d.txt")))
+        Assert.True(File.Exists(Path.Combine(root, "B", ".d.txt")))
+        Assert.Equal({Path.Combine(root, "B"), Path.Combine(root, "C")}, f.lvwFiles.Items.Cast(Of ListViewItem)().Select(Function(item) item.SubItems(1).Text).OrderBy(Function(d) d).ToArray())
+        f.Close()
     End Sub
 
     <Fact>
