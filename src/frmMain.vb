@@ -34,7 +34,7 @@ Public Class frmMain
     Private mSize As New ArrayList                                                  'Create an array for storing file Size data
     Private mModified As New ArrayList                                              'Create an array for storing file Modified data
 
-    Private m1 As New ArrayList                                                     'Create another array for storing paths
+    Private mListed As New ArrayList                                                'Create an array for storing the paths of listed files
 
     ''' <summary>
     ''' An Integer, as an ArrayList index is, so it reaches every file that intCurFile counts.
@@ -50,7 +50,7 @@ Public Class frmMain
             Me.lvwFiles.Items.Clear()                                               'Clear the listview
             ' The searches compare against everything in the arrays, so the arrays must be empty
             ' and intCurFile zero before a new scan starts.
-            Me.m1.Clear()                                                           'Clear all the arrays
+            Me.mListed.Clear()                                                           'Clear all the arrays
             Me.mFile.Clear()
             Me.mDir.Clear()
             Me.mSize.Clear()
@@ -119,20 +119,20 @@ Public Class frmMain
 
                     If mFile(i).ToString = aryFi.Name Then                                              'if the filename=filename in mFile array
 
-                        ' m1 holds the full path of every file already listed, so a file that
+                        ' mListed holds the full path of every file already listed, so a file that
                         ' matches several earlier files is shown only once. For example, with
                         ' a.txt in folders A, B and C, A and B are listed when B is seen, and only
                         ' C is added when C is seen. The key built here must be the same string as
                         ' aryFi.FullName for that file, or the file is listed twice.
-                        If m1.Contains(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i)) = False Then                  'Search for files that match and Filename is not already displayed in the ListView
-                            m1.Add(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i).ToString)                          'Add Filename to the m1 array to avoid duplicates in mFile
+                        If mListed.Contains(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i)) = False Then                  'Search for files that match and Filename is not already displayed in the ListView
+                            mListed.Add(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i).ToString)                          'Add Filename to the mListed array to avoid duplicates in mFile
                             liFind = Me.lvwFiles.Items.Add(mFile(i).ToString)                           'Add a listview item with filename
                             liFind.SubItems.Add(mDir(i).ToString)                                       'Add Filename directory
                             liFind.SubItems.Add(mSize(i).ToString)                                      'Add Filename Size
                             liFind.SubItems.Add(mModified(i).ToString)                                  'Add Filename Modified
                         End If
-                        If m1.Contains(aryFi.FullName) = False Then                                     'Add the orginal Filename and path info to the m1 array to avoid duplicates in mFile
-                            m1.Add(aryFi.FullName)
+                        If mListed.Contains(aryFi.FullName) = False Then                                     'Add the orginal Filename and path info to the mListed array to avoid duplicates in mFile
+                            mListed.Add(aryFi.FullName)
                             liFind = Me.lvwFiles.Items.Add(aryFi.Name)                                  'Add a listview item with the original filename
                             liFind.SubItems.Add(aryFi.DirectoryName)                                    'Add Original Directory
                             liFind.SubItems.Add(aryFi.Length)                                           'Add Size of original file
@@ -146,7 +146,7 @@ Public Class frmMain
                 intCurFile += 1                                                                         ' Add data to mFile arrays for the next search
                 mFile.Add(aryFi.Name)
                 ' This stores the DirectoryInfo, not a string. Its ToString is what builds the
-                ' paths used in m1 and shown in the list.
+                ' paths used in mListed and shown in the list.
                 mDir.Add(aryFi.Directory)
                 mSize.Add(aryFi.Length)
                 mModified.Add(aryFi.LastWriteTime)
@@ -175,15 +175,15 @@ Public Class frmMain
                 For i = 0 To intCurFile - 1
                     ' Both the name and the byte length must match.
                     If (mFile(i).ToString = aryFi.Name And mSize(i) = aryFi.Length) Then                'else if filename and size matches
-                        If m1.Contains(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i)) = False Then                  '''If we have an original file to compare to
-                            m1.Add(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i).ToString)
+                        If mListed.Contains(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i)) = False Then                  '''If we have an original file to compare to
+                            mListed.Add(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i).ToString)
                             liFind = Me.lvwFiles.Items.Add(mFile(i).ToString)
                             liFind.SubItems.Add(mDir(i).ToString)
                             liFind.SubItems.Add(mSize(i).ToString)
                             liFind.SubItems.Add(mModified(i).ToString)
                         End If
-                        If m1.Contains(aryFi.FullName) = False Then                                     '''If we have the current file in listview,add it to mFile
-                            m1.Add(aryFi.FullName)
+                        If mListed.Contains(aryFi.FullName) = False Then                                     '''If we have the current file in listview,add it to mFile
+                            mListed.Add(aryFi.FullName)
                             liFind = Me.lvwFiles.Items.Add(aryFi.Name)
                             liFind.SubItems.Add(aryFi.DirectoryName)
                             liFind.SubItems.Add(aryFi.Length)
@@ -227,15 +227,15 @@ Public Class frmMain
                         ' Equal CRC32 values are taken as equal contents. A 32-bit checksum can
                         ' coincide for two different files of the same size.
                         If CheckCRC32(mDir(i).ToString & "\" & mFile(i).ToString) = CheckCRC32(aryFi.FullName) Then ' Check the file's contents using CRC32 class
-                            If m1.Contains(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i)) = False Then                  '''If we have an original file to compare to
-                                m1.Add(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i).ToString)
+                            If mListed.Contains(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i)) = False Then                  '''If we have an original file to compare to
+                                mListed.Add(mDir(i).ToString & IO.Path.DirectorySeparatorChar & mFile(i).ToString)
                                 liFind = Me.lvwFiles.Items.Add(mFile(i).ToString)
                                 liFind.SubItems.Add(mDir(i).ToString)
                                 liFind.SubItems.Add(mSize(i).ToString)
                                 liFind.SubItems.Add(mModified(i).ToString)
                             End If
-                            If m1.Contains(aryFi.FullName) = False Then                                     '''If we have the current file in listview,add it to mFile
-                                m1.Add(aryFi.FullName)
+                            If mListed.Contains(aryFi.FullName) = False Then                                     '''If we have the current file in listview,add it to mFile
+                                mListed.Add(aryFi.FullName)
                                 liFind = Me.lvwFiles.Items.Add(aryFi.Name)
                                 liFind.SubItems.Add(aryFi.DirectoryName)
                                 liFind.SubItems.Add(aryFi.Length)
@@ -346,7 +346,7 @@ Public Class frmMain
             End If
 
             File.Move(strOldFilename, strNewFilename)
-            ' Only the file name text changes. The directory column and m1 are left as they were.
+            ' Only the file name text changes. The directory column and mListed are left as they were.
             Me.lvwFiles.Items(itmIndex).Text = strInputbox                                                                  'rename the item in listview
             Me.panDir.Text = "File Renamed"
         Catch ex As Exception
@@ -560,7 +560,7 @@ Public Class frmMain
         ' current filter and search method. Keep the two in step when changing either.
         If intScan = 1 Then                                                                 'Rescan if we have previosly scanned a folder,
             Me.lvwFiles.Items.Clear()
-            Me.m1.Clear()                                                                   'Clear all the arrays and listview
+            Me.mListed.Clear()                                                                   'Clear all the arrays and listview
             Me.mFile.Clear()
             Me.mDir.Clear()
             Me.mSize.Clear()
