@@ -74,8 +74,8 @@ Public Class frmMain
                 contentsSearch(fbdOpen.SelectedPath)
             End If
             Dim dtEnd As Date = System.DateTime.Now                                 'Declare an ending time slot
-            Dim dt1 As System.TimeSpan = dtEnd.Subtract(dtStart)                    'Subtract one time from the other
-            Me.panTime.Text = dt1.TotalSeconds & " Seconds"                         'Show the time it took to complete the task
+            Dim tsDuration As System.TimeSpan = dtEnd.Subtract(dtStart)             'Subtract one time from the other
+            Me.panTime.Text = tsDuration.TotalSeconds & " Seconds"                  'Show the time it took to complete the task
             Me.Cursor = Cursors.Arrow                                               'Change cursor
             Me.panDir.Text = "Completed scanning: " & Me.fbdOpen.SelectedPath       ' Indicate that folder scanning is completed
             Me.panFound.Text = "Duplicate Files: " & Me.lvwFiles.Items.Count        'Show the number of duplicates found.
@@ -260,7 +260,7 @@ Public Class frmMain
         Dim strFileName As String                                               'Declare a variable for filename
         Dim myStream As StreamWriter                                            'Declare a variable for storing the File info
         Dim strTxt As String                                                    'Declare a variable for storing data
-        Dim foo As ListViewItem
+        Dim liFile As ListViewItem
         Try
             With Me.sfdSave
                 ' strFileName is still Nothing here, so the dialog opens with no file name.
@@ -276,16 +276,16 @@ Public Class frmMain
                     If .FilterIndex = 2 Then                                                    'Save it in Tab delimited format
                         strTxt = "Filename" & vbTab & "Directory" & vbTab & "Bytes" & vbTab & "Modified"
                         myStream.WriteLine(strTxt)
-                        For Each foo In Me.lvwFiles.Items
-                            strTxt = foo.Text & vbTab & foo.SubItems(1).Text & vbTab & foo.SubItems(2).Text & vbTab & foo.SubItems(3).Text
+                        For Each liFile In Me.lvwFiles.Items
+                            strTxt = liFile.Text & vbTab & liFile.SubItems(1).Text & vbTab & liFile.SubItems(2).Text & vbTab & liFile.SubItems(3).Text
                             myStream.WriteLine(strTxt)                                          ' Save information for each file
                         Next
                     End If
                     If .FilterIndex = 1 Then                                                    'Save it in CVS format
                         strTxt = "Filename" & "," & "Directory" & "," & "Bytes" & "," & "Modified" 'Write the header row 
                         myStream.WriteLine(strTxt)
-                        For Each foo In Me.lvwFiles.Items
-                            strTxt = csvField(foo.Text) & "," & csvField(foo.SubItems(1).Text) & "," & csvField(foo.SubItems(2).Text) & "," & csvField(foo.SubItems(3).Text) ' Write the data
+                        For Each liFile In Me.lvwFiles.Items
+                            strTxt = csvField(liFile.Text) & "," & csvField(liFile.SubItems(1).Text) & "," & csvField(liFile.SubItems(2).Text) & "," & csvField(liFile.SubItems(3).Text) ' Write the data
                             myStream.WriteLine(strTxt)
                         Next
                     End If
@@ -408,7 +408,7 @@ Public Class frmMain
         Try
             ' VB sizes arrays by upper bound, so this has Count + 1 slots. Slot 0 is never used
             ' because entries start at 1.
-            Dim Arr(lvwFiles.SelectedItems.Count) As Integer
+            Dim aryDeleted(lvwFiles.SelectedItems.Count) As Integer
 
             If lvwFiles.SelectedItems.Count > 0 Then
                 If MsgBox("Are you sure you want to delete this file(s)?", MsgBoxStyle.YesNo, Nothing) = MsgBoxResult.Yes Then ' Check if we selected any files to delete and ask the user if he wants to delete it.
@@ -424,7 +424,7 @@ Public Class frmMain
                             Else
                                 File.Delete(strFilenamePath)                                                ' Delete the file
                                 intDeleted = intDeleted + 1
-                                Arr(intDeleted) = itmIndex
+                                aryDeleted(intDeleted) = itmIndex
                                 Me.panDir.Text = "File(s) Deleted"
                             End If
                         End If
@@ -434,9 +434,9 @@ Public Class frmMain
 
                         ' Rows are removed from the last stored entry back to the first, so a
                         ' higher index goes before a lower one and the lower indexes stay valid.
-                        ' For example, if rows 2, 5 and 7 are deleted, Arr(1..3) = 2, 5, 7 and
+                        ' For example, if rows 2, 5 and 7 are deleted, aryDeleted(1..3) = 2, 5, 7 and
                         ' they are removed as 7, 5, 2.
-                        Me.lvwFiles.Items(Arr(intDeleted - i)).Remove()
+                        Me.lvwFiles.Items(aryDeleted(intDeleted - i)).Remove()
                     Next
 
                 End If
@@ -581,8 +581,8 @@ Public Class frmMain
                 contentsSearch(fbdOpen.SelectedPath)
             End If
             Dim dtEnd As Date = System.DateTime.Now
-            Dim dt1 As System.TimeSpan = dtEnd.Subtract(dtStart)
-            Me.panTime.Text = dt1.TotalSeconds & " Seconds"
+            Dim tsDuration As System.TimeSpan = dtEnd.Subtract(dtStart)
+            Me.panTime.Text = tsDuration.TotalSeconds & " Seconds"
             Me.Cursor = Cursors.Arrow
             Me.panDir.Text = "Completed scanning: " & Me.fbdOpen.SelectedPath
             Me.panFound.Text = "Duplicate Files: " & Me.lvwFiles.Items.Count
