@@ -365,15 +365,13 @@ Public Class frmMain
         ' compare two results with =.
         Dim fs As IO.FileStream
         Dim vCRC32 As CRC32
-        Dim vRes As Integer
 
         vCRC32 = New CRC32()
         ' Read access with FileShare.Read lets other programs read the file while it is hashed,
         ' but not write to it. 8192 is the read buffer size in bytes.
-        fs = New IO.FileStream(Path, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read, CType(8192, Integer))
+        fs = New IO.FileStream(Path, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read, 8192)
         Try
-            vRes = vCRC32.GetCrc32(fs)
-            CheckCRC32 = vRes
+            CheckCRC32 = vCRC32.GetCrc32(fs)
         Finally
             fs.Close()
         End Try
