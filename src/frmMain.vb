@@ -267,7 +267,7 @@ Public Class frmMain
                 .FileName = strFileName
                 ' This replaces the filter set in the designer. FilterIndex below is 1-based
                 ' against this string.
-                .Filter = "Comma delimited (*.csv)|*.csv|Text files (*.txt)|*.txt|All files|*.*" 'Show save dialog and specify that we want to save a list in a text or CVS file
+                .Filter = "Comma delimited (*.csv)|*.csv|Text files (*.txt)|*.txt|All files|*.*" 'Show save dialog and specify that we want to save a list in a text or CSV file
                 If (.ShowDialog = DialogResult.OK) Then
                     strFileName = .FileName                                                     ' If we have a Filename
                     ' The file is created before the format check, so choosing "All files" (index
@@ -281,7 +281,7 @@ Public Class frmMain
                             myStream.WriteLine(strTxt)                                          ' Save information for each file
                         Next
                     End If
-                    If .FilterIndex = 1 Then                                                    'Save it in CVS format
+                    If .FilterIndex = 1 Then                                                    'Save it in CSV format
                         strTxt = "Filename" & "," & "Directory" & "," & "Bytes" & "," & "Modified" 'Write the header row 
                         myStream.WriteLine(strTxt)
                         For Each liFile In Me.lvwFiles.Items
