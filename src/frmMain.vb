@@ -50,7 +50,7 @@ Public Class frmMain
             Me.lvwFiles.Items.Clear()                                               'Clear the listview
             ' The searches compare against everything in the arrays, so the arrays must be empty
             ' and intCurFile zero before a new scan starts.
-            Me.mListed.Clear()                                                           'Clear all the arrays
+            Me.mListed.Clear()                                                      'Clear all the arrays
             Me.mFile.Clear()
             Me.mDir.Clear()
             Me.mSize.Clear()
@@ -558,7 +558,7 @@ Public Class frmMain
         ' current filter and search method. Keep the two in step when changing either.
         If intScan = 1 Then                                                                 'Rescan if we have previosly scanned a folder,
             Me.lvwFiles.Items.Clear()
-            Me.mListed.Clear()                                                                   'Clear all the arrays and listview
+            Me.mListed.Clear()                                                              'Clear all the arrays and listview
             Me.mFile.Clear()
             Me.mDir.Clear()
             Me.mSize.Clear()
